@@ -524,7 +524,7 @@ Public Class Form1
             SpeedMinLabel.Text = CInt(DatMin(2))
             ZeitMinLabel.Text = CInt(DatMin(1) / 1000)
             ZeitMaxLabel.Text = CInt(DatMax(1) / 1000)
-            ZeitMittLabel.Text = CInt((DatMax(1) - DatMin(1)) / 2000)
+            ZeitMittLabel.Text = CInt((DatMax(1) + DatMin(1)) / 2000)
 
             SpeedPictureBox.Image = MalBild
 
