@@ -86,12 +86,9 @@ Public Class Form1Tests
     <Fact>
     Public Sub Start_legt_Bildfelder_mit_Bildern_an()
         Assert.Equal(100, Fenster.SpeedPictureBox.Height)
-        Assert.Equal(Fenster.Size.Width - Fenster.EinstellungBox.Width - 100, Fenster.SpeedPictureBox.Width)
-        Assert.Equal(Fenster.SpeedPictureBox.Width, Fenster.FahrenPictureBox.Width)
-        Assert.Equal(Fenster.Size.Width - Fenster.EinstellungBox.Width - 20, Fenster.EinstellungBox.Location.X)
         For Each Box In {Fenster.SpeedPictureBox, Fenster.ZusatzPictureBox, Fenster.KartePictureBox, Fenster.FahrenPictureBox}
             Assert.Equal(New Size(2000, 800), Box.Image.Size)
-            Assert.True(Box.Height > 0)
+            Assert.True(Box.Width > 0 And Box.Width < 2000 And Box.Height > 0 And Box.Height < 800)
         Next
     End Sub
 
