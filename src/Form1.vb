@@ -192,6 +192,8 @@ Public Class Form1
     End Sub
 
     Private Sub PlayKnopf_Click(sender As Object, e As EventArgs) Handles PlayKnopf.Click
+        ' Takt is 0 before a load and not a number after a load of one row.
+        If Not Takt > 0 Then Exit Sub
         If RouteAktiv = False Then
             RouteAktiv = True
             ' The start row is read only when starting. A resume keeps the position and only picks
@@ -225,7 +227,7 @@ Public Class Form1
     Private Sub BackKnopf_Click(sender As Object, e As EventArgs) Handles BackKnopf.Click
         ' Back only reverses an active replay. The step becomes negative and the clamp stops it at
         ' row 1.
-        If RouteAktiv = True Then
+        If RouteAktiv = True And Takt > 0 Then
             Schrittroute = -1 * Math.Truncate(Val(PlayFaktorBox.Text) * Timertakt / Takt)
             RouteTimer.Enabled = True
         End If
@@ -255,6 +257,7 @@ Public Class Form1
     Private Sub MalPlayKnopf_Click(sender As Object, e As EventArgs) Handles MalPlayKnopf.Click
         Dim i, j, xj As Integer
 
+        If Not Takt > 0 Then Exit Sub
         If MalenAktiv = False Then
             j = Val(StartSprungBox.Text)
             xj = Val(StoppSprungBox.Text)
@@ -311,7 +314,7 @@ Public Class Form1
     End Sub
 
     Private Sub MalBackKnopf_Click(sender As Object, e As EventArgs) Handles MalBackKnopf.Click
-        If MalenAktiv = True Then
+        If MalenAktiv = True And Takt > 0 Then
             schrittMalen = -1 * Math.Truncate(Val(MalSpielfaktorbox.Text) * MalTimerTakt / Takt)
             MalTimer.Enabled = True
         End If
@@ -399,54 +402,57 @@ Public Class Form1
         Dim j As Integer
 
         Datei = My.Computer.FileSystem.OpenTextFileReader(LadeDialog.FileName)
-        ' Skips the header line that FileOk listed.
-        Zeile = Datei.ReadLine()
-        Ausgabe.Text = "Laden"
-
-        For j = 1 To maxspalte
-            ' Seeds chosen so the first row replaces them.
-            DatMax(j) = -100000000.0
-            DatMin(j) = 100000000.0
-        Next j
-
-        ' Reading stops after maxzeile rows, and further rows are ignored.
-        Do While Datei.EndOfStream = False And NZeile < maxzeile
+        Try
+            ' Skips the header line that FileOk listed.
             Zeile = Datei.ReadLine()
-            Felder = Split(Zeile, ";")
-            NZeile = NZeile + 1
-            For j = 1 To maxspalte
-                Select Case (j)
-                    Case 1
-                        ' The column boxes are 1-based and Felder is 0-based. Val returns 0 for
-                        ' text it cannot read as a number.
-                        daten(NZeile, j) = Val(Felder(CInt(ZeitBox.Text) - 1))
-                    Case 2
-                        daten(NZeile, j) = Val(Felder(CInt(SpeedBox.Text) - 1))
-                    Case 3
-                        daten(NZeile, j) = Val(Felder(CInt(ZusatzBox.Text) - 1))
-                    Case 4
-                        daten(NZeile, j) = Val(Felder(CInt(AutoXBox.Text) - 1))
-                    Case 5
-                        daten(NZeile, j) = Val(Felder(CInt(AutoYBox.Text) - 1))
-                    Case 6
-                        daten(NZeile, j) = Val(Felder(CInt(ObjektXBox.Text) - 1))
-                    Case 7
-                        daten(NZeile, j) = Val(Felder(CInt(ObjektYBox.Text) - 1))
-                End Select
-                If daten(NZeile, j) > DatMax(j) Then DatMax(j) = daten(NZeile, j)
-                If daten(NZeile, j) < DatMin(j) Then DatMin(j) = daten(NZeile, j)
-            Next j
-        Loop
+            Ausgabe.Text = "Laden"
 
-        NDaten = NZeile
-        If NDaten > 0 Then
-            ' Mean sample spacing in ms, assuming evenly spaced rows. Example: times 0 to 99,990
-            ' over 10,000 rows give 10 ms.
-            Takt = (daten(NDaten, 1) - daten(1, 1)) / (NDaten - 1)
-            MesstaktLabel.Text = Takt.ToString("###") + " ms."
-            AnzeigeAnzahlLabel.Text = NDaten.ToString("############") + " Werte."
-        End If
-        Datei.Close()
+            For j = 1 To maxspalte
+                ' Seeds chosen so the first row replaces them.
+                DatMax(j) = -100000000.0
+                DatMin(j) = 100000000.0
+            Next j
+
+            ' Reading stops after maxzeile rows, and further rows are ignored.
+            Do While Datei.EndOfStream = False And NZeile < maxzeile
+                Zeile = Datei.ReadLine()
+                Felder = Split(Zeile, ";")
+                NZeile = NZeile + 1
+                For j = 1 To maxspalte
+                    Select Case (j)
+                        Case 1
+                            ' The column boxes are 1-based and Felder is 0-based. Val returns 0 for
+                            ' text it cannot read as a number.
+                            daten(NZeile, j) = Val(Felder(CInt(ZeitBox.Text) - 1))
+                        Case 2
+                            daten(NZeile, j) = Val(Felder(CInt(SpeedBox.Text) - 1))
+                        Case 3
+                            daten(NZeile, j) = Val(Felder(CInt(ZusatzBox.Text) - 1))
+                        Case 4
+                            daten(NZeile, j) = Val(Felder(CInt(AutoXBox.Text) - 1))
+                        Case 5
+                            daten(NZeile, j) = Val(Felder(CInt(AutoYBox.Text) - 1))
+                        Case 6
+                            daten(NZeile, j) = Val(Felder(CInt(ObjektXBox.Text) - 1))
+                        Case 7
+                            daten(NZeile, j) = Val(Felder(CInt(ObjektYBox.Text) - 1))
+                    End Select
+                    If daten(NZeile, j) > DatMax(j) Then DatMax(j) = daten(NZeile, j)
+                    If daten(NZeile, j) < DatMin(j) Then DatMin(j) = daten(NZeile, j)
+                Next j
+            Loop
+
+            NDaten = NZeile
+            If NDaten > 0 Then
+                ' Mean sample spacing in ms, assuming evenly spaced rows. Example: times 0 to 99,990
+                ' over 10,000 rows give 10 ms.
+                Takt = (daten(NDaten, 1) - daten(1, 1)) / (NDaten - 1)
+                MesstaktLabel.Text = Takt.ToString("###") + " ms."
+                AnzeigeAnzahlLabel.Text = NDaten.ToString("############") + " Werte."
+            End If
+        Finally
+            Datei.Close()
+        End Try
     End Sub
 
     Private Sub VariablenKnopf_Click(sender As Object, e As EventArgs) Handles VariablenKnopf.Click
@@ -506,7 +512,12 @@ Public Class Form1
             ' Example: 100,000 rows over 1,500 pixels gives 67, so column i samples row 67·i and
             ' 1,492 columns are drawn. Each column shows one sample, not an average.
             SpeedUnitX = Math.Truncate(NDaten / speedbreit) + 1
-            SpeedFaktorY = speedhoch / (DatMax(2) - DatMin(2))
+            ' A constant speed has zero range. Factor 0 then leaves every bar at height 0.
+            If (DatMax(2) - DatMin(2)) > 0 Then
+                SpeedFaktorY = speedhoch / (DatMax(2) - DatMin(2))
+            Else
+                SpeedFaktorY = 0.0
+            End If
             ' i runs up to speedbreit and is written with SetPixel, so speedbreit must stay below
             ' the bitmap width of 2000.
             For i = 1 To speedbreit
@@ -559,8 +570,16 @@ Public Class Form1
 
             ' Each axis gets its own scale, so the route fills the box and its aspect ratio is not
             ' kept. Example: an X range of 2,000 over 448 pixels gives 0.224 px per unit.
-            faktorkarteX = KartePictureBox.Width / (DatMax(4) - DatMin(4))
-            faktorkarteY = KartePictureBox.Height / (DatMax(5) - DatMin(5))
+            If DatMax(4) = DatMin(4) Then
+                faktorkarteX = 1.0
+            Else
+                faktorkarteX = KartePictureBox.Width / (DatMax(4) - DatMin(4))
+            End If
+            If DatMax(5) = DatMin(5) Then
+                faktorkarteY = 1.0
+            Else
+                faktorkarteY = KartePictureBox.Height / (DatMax(5) - DatMin(5))
+            End If
 
             Dim x1, y1 As Integer
             Dim x2, y2 As Integer

@@ -32,12 +32,12 @@ Public Class Form1Tests
         GetType(FileDialog).GetMethod("OnFileOk", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Fenster.LadeDialog, {New CancelEventArgs()})
     End Sub
 
-    Private Sub Uebernehmen(Optional Speed As String = "2", Optional Zusatz As String = "3")
+    Private Sub Uebernehmen(Optional Speed As String = "2", Optional Zusatz As String = "3", Optional AutoX As String = "4")
         Laden()
         Fenster.ZeitBox.Text = "1"
         Fenster.SpeedBox.Text = Speed
         Fenster.ZusatzBox.Text = Zusatz
-        Fenster.AutoXBox.Text = "4"
+        Fenster.AutoXBox.Text = AutoX
         Fenster.AutoYBox.Text = "5"
         Fenster.ObjektXBox.Text = "6"
         Fenster.ObjektYBox.Text = "7"
@@ -97,6 +97,7 @@ Public Class Form1Tests
         Laden()
         Assert.Equal({"1 Zeit", "2 V", "3 Zusatz", "4 X", "5 Y", "6 OX", "7 OY", "8 Konst"}, Fenster.VariablenBox.Items.Cast(Of String)())
         Assert.Equal(Datei, Fenster.DateinameLabel.Text)
+        Assert.True(IO.Path.GetFileName(Datei) Like Fenster.LadeDialog.Filter.Split("|"c)(1))
     End Sub
 
     <Fact>
@@ -186,10 +187,24 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Konstanter_Zusatzkanal_zeichnet_keine_Balken()
+    Public Sub Konstante_Spalten_zeichnen_keine_Balken()
         Uebernehmen(Zusatz:="8")
         Assert.Equal("7", Fenster.ZusatzMaxLabel.Text)
         Assert.False(Schwarz(Fenster.ZusatzPictureBox, 150, 92))
+        ' Stehendes Fahrzeug: Geschwindigkeit und Auto X bleiben gleich.
+        Uebernehmen(Speed:="8", AutoX:="8")
+        Assert.Equal("7", Fenster.SpeedMaxLabel.Text)
+        Assert.False(Schwarz(Fenster.SpeedPictureBox, 150, 92))
+        Fenster.PlayKnopf.PerformClick()
+        Ticken(Fenster.RouteTimer)
+        Assert.Equal("10.200 s, Zeile 21", Fenster.AktSekundeLabel.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Abspielen_ohne_Daten_startet_nicht()
+        Fenster.PlayKnopf.PerformClick()
+        Fenster.MalPlayKnopf.PerformClick()
+        Assert.False(Fenster.RouteTimer.Enabled Or Fenster.MalTimer.Enabled)
     End Sub
 
     <Fact>
