@@ -144,7 +144,7 @@ Public Class Form1
         LadeDialog.ShowDialog()
     End Sub
 
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles RouteTimer.Tick
+    Private Sub RouteTimer_Tick(sender As Object, e As EventArgs) Handles RouteTimer.Tick
         Dim i, j, k As Integer
         Dim x1, y1 As Integer
 
