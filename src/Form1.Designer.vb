@@ -94,10 +94,10 @@ Partial Class Form1
         Me.MalPlayKnopf = New System.Windows.Forms.Button()
         Me.MalPauseKnopf = New System.Windows.Forms.Button()
         Me.MalTimer = New System.Windows.Forms.Timer(Me.components)
-        Me.FahrMaxYLabel = New System.Windows.Forms.TextBox()
-        Me.FahrMinYLabel = New System.Windows.Forms.TextBox()
-        Me.FahrMinXLabel = New System.Windows.Forms.TextBox()
-        Me.FahrMaxXLabel = New System.Windows.Forms.TextBox()
+        Me.FahrMaxYBox = New System.Windows.Forms.TextBox()
+        Me.FahrMinYBox = New System.Windows.Forms.TextBox()
+        Me.FahrMinXBox = New System.Windows.Forms.TextBox()
+        Me.FahrMaxXBox = New System.Windows.Forms.TextBox()
         Me.ZusatzTitelLabel = New System.Windows.Forms.Label()
         Me.ZusatzMinLabel = New System.Windows.Forms.Label()
         Me.ZusatzMaxLabel = New System.Windows.Forms.Label()
@@ -825,41 +825,41 @@ Partial Class Form1
         '
         Me.MalTimer.Interval = 200
         '
-        'FahrMaxYLabel
+        'FahrMaxYBox
         '
-        Me.FahrMaxYLabel.Location = New System.Drawing.Point(8, 334)
-        Me.FahrMaxYLabel.Name = "FahrMaxYLabel"
-        Me.FahrMaxYLabel.Size = New System.Drawing.Size(53, 26)
-        Me.FahrMaxYLabel.TabIndex = 52
-        Me.FahrMaxYLabel.Text = "1"
-        Me.FahrMaxYLabel.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.FahrMaxYBox.Location = New System.Drawing.Point(8, 334)
+        Me.FahrMaxYBox.Name = "FahrMaxYBox"
+        Me.FahrMaxYBox.Size = New System.Drawing.Size(53, 26)
+        Me.FahrMaxYBox.TabIndex = 52
+        Me.FahrMaxYBox.Text = "1"
+        Me.FahrMaxYBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'FahrMinYLabel
+        'FahrMinYBox
         '
-        Me.FahrMinYLabel.Location = New System.Drawing.Point(4, 431)
-        Me.FahrMinYLabel.Name = "FahrMinYLabel"
-        Me.FahrMinYLabel.Size = New System.Drawing.Size(53, 26)
-        Me.FahrMinYLabel.TabIndex = 53
-        Me.FahrMinYLabel.Text = "1"
-        Me.FahrMinYLabel.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.FahrMinYBox.Location = New System.Drawing.Point(4, 431)
+        Me.FahrMinYBox.Name = "FahrMinYBox"
+        Me.FahrMinYBox.Size = New System.Drawing.Size(53, 26)
+        Me.FahrMinYBox.TabIndex = 53
+        Me.FahrMinYBox.Text = "1"
+        Me.FahrMinYBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'FahrMinXLabel
+        'FahrMinXBox
         '
-        Me.FahrMinXLabel.Location = New System.Drawing.Point(63, 480)
-        Me.FahrMinXLabel.Name = "FahrMinXLabel"
-        Me.FahrMinXLabel.Size = New System.Drawing.Size(53, 26)
-        Me.FahrMinXLabel.TabIndex = 54
-        Me.FahrMinXLabel.Text = "1"
-        Me.FahrMinXLabel.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.FahrMinXBox.Location = New System.Drawing.Point(63, 480)
+        Me.FahrMinXBox.Name = "FahrMinXBox"
+        Me.FahrMinXBox.Size = New System.Drawing.Size(53, 26)
+        Me.FahrMinXBox.TabIndex = 54
+        Me.FahrMinXBox.Text = "1"
+        Me.FahrMinXBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'FahrMaxXLabel
+        'FahrMaxXBox
         '
-        Me.FahrMaxXLabel.Location = New System.Drawing.Point(458, 480)
-        Me.FahrMaxXLabel.Name = "FahrMaxXLabel"
-        Me.FahrMaxXLabel.Size = New System.Drawing.Size(53, 26)
-        Me.FahrMaxXLabel.TabIndex = 55
-        Me.FahrMaxXLabel.Text = "1"
-        Me.FahrMaxXLabel.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.FahrMaxXBox.Location = New System.Drawing.Point(458, 480)
+        Me.FahrMaxXBox.Name = "FahrMaxXBox"
+        Me.FahrMaxXBox.Size = New System.Drawing.Size(53, 26)
+        Me.FahrMaxXBox.TabIndex = 55
+        Me.FahrMaxXBox.Text = "1"
+        Me.FahrMaxXBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'ZusatzTitelLabel
         '
@@ -920,10 +920,10 @@ Partial Class Form1
         Me.Controls.Add(Me.ZusatzMinLabel)
         Me.Controls.Add(Me.ZusatzMaxLabel)
         Me.Controls.Add(Me.ZusatzPictureBox)
-        Me.Controls.Add(Me.FahrMaxXLabel)
-        Me.Controls.Add(Me.FahrMinXLabel)
-        Me.Controls.Add(Me.FahrMinYLabel)
-        Me.Controls.Add(Me.FahrMaxYLabel)
+        Me.Controls.Add(Me.FahrMaxXBox)
+        Me.Controls.Add(Me.FahrMinXBox)
+        Me.Controls.Add(Me.FahrMinYBox)
+        Me.Controls.Add(Me.FahrMaxYBox)
         Me.Controls.Add(Me.FahrGroupBox)
         Me.Controls.Add(Me.FahrenPictureBox)
         Me.Controls.Add(Me.KarteYMaxLabel)
@@ -1026,10 +1026,10 @@ Partial Class Form1
     Friend WithEvents AbstandLabel As Label
     Friend WithEvents Label16 As Label
     Friend WithEvents SkalierKnopf As Button
-    Friend WithEvents FahrMaxYLabel As TextBox
-    Friend WithEvents FahrMinYLabel As TextBox
-    Friend WithEvents FahrMinXLabel As TextBox
-    Friend WithEvents FahrMaxXLabel As TextBox
+    Friend WithEvents FahrMaxYBox As TextBox
+    Friend WithEvents FahrMinYBox As TextBox
+    Friend WithEvents FahrMinXBox As TextBox
+    Friend WithEvents FahrMaxXBox As TextBox
     Friend WithEvents ZusatzTitelLabel As Label
     Friend WithEvents ZusatzMinLabel As Label
     Friend WithEvents ZusatzMaxLabel As Label

@@ -130,10 +130,10 @@ Public Class Form1
         MalFahrenGrafik.FillRectangle(Brushes.White, 0, 0, speedbreit, FahrenPictureBox.Height)
         FahrenPictureBox.Image = MalFahren
 
-        FahrMaxYLabel.Location = New Point(SpeedMinLabel.Location.X, FahrenPictureBox.Location.Y)
-        FahrMinYLabel.Location = New Point(SpeedMinLabel.Location.X, FahrenPictureBox.Location.Y + FahrenPictureBox.Height - FahrMinYLabel.Height)
-        FahrMinXLabel.Location = New Point(FahrenPictureBox.Location.X, FahrenPictureBox.Location.Y + FahrenPictureBox.Height + 10)
-        FahrMaxXLabel.Location = New Point(FahrenPictureBox.Location.X + FahrenPictureBox.Width - FahrMaxXLabel.Width, FahrenPictureBox.Location.Y + FahrenPictureBox.Height + 10)
+        FahrMaxYBox.Location = New Point(SpeedMinLabel.Location.X, FahrenPictureBox.Location.Y)
+        FahrMinYBox.Location = New Point(SpeedMinLabel.Location.X, FahrenPictureBox.Location.Y + FahrenPictureBox.Height - FahrMinYBox.Height)
+        FahrMinXBox.Location = New Point(FahrenPictureBox.Location.X, FahrenPictureBox.Location.Y + FahrenPictureBox.Height + 10)
+        FahrMaxXBox.Location = New Point(FahrenPictureBox.Location.X + FahrenPictureBox.Width - FahrMaxXBox.Width, FahrenPictureBox.Location.Y + FahrenPictureBox.Height + 10)
 
         FaktormalenX = 1.0
         FaktorMalenY = 1.0
@@ -234,12 +234,12 @@ Public Class Form1
     End Sub
 
     Private Sub SkalierKnopf_Click(sender As Object, e As EventArgs) Handles SkalierKnopf.Click
-        ' The box at the left edge (FahrMinXLabel) holds the larger X because the plot is
+        ' The box at the left edge (FahrMinXBox) holds the larger X because the plot is
         ' mirrored. Editing these four boxes and pressing Skalieren zooms the replay view.
-        MalXMax = Val(FahrMinXLabel.Text)
-        MalYMax = Val(FahrMaxYLabel.Text)
-        MalXMin = Val(FahrMaxXLabel.Text)
-        MalYMin = Val(FahrMinYLabel.Text)
+        MalXMax = Val(FahrMinXBox.Text)
+        MalYMax = Val(FahrMaxYBox.Text)
+        MalXMin = Val(FahrMaxXBox.Text)
+        MalYMin = Val(FahrMinYBox.Text)
 
         If MalXMax = MalXMin Then
             FaktormalenX = 1.0
@@ -277,10 +277,10 @@ Public Class Form1
             Next i
 
             ' Writes the bounds back in the same left-max layout that SkalierKnopf reads.
-            FahrMinXLabel.Text = CInt(MalXMax)
-            FahrMinYLabel.Text = CInt(MalYMin)
-            FahrMaxXLabel.Text = CInt(MalXMin)
-            FahrMaxYLabel.Text = CInt(MalYMax)
+            FahrMinXBox.Text = CInt(MalXMax)
+            FahrMinYBox.Text = CInt(MalYMin)
+            FahrMaxXBox.Text = CInt(MalXMin)
+            FahrMaxYBox.Text = CInt(MalYMax)
 
             If MalXMax = MalXMin Then
                 FaktormalenX = 1.0

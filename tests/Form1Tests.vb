@@ -52,10 +52,10 @@ Public Class Form1Tests
     End Sub
 
     Private Sub Skalieren(XMax As String, XMin As String, YMax As String, YMin As String)
-        Fenster.FahrMinXLabel.Text = XMax
-        Fenster.FahrMaxXLabel.Text = XMin
-        Fenster.FahrMaxYLabel.Text = YMax
-        Fenster.FahrMinYLabel.Text = YMin
+        Fenster.FahrMinXBox.Text = XMax
+        Fenster.FahrMaxXBox.Text = XMin
+        Fenster.FahrMaxYBox.Text = YMax
+        Fenster.FahrMinYBox.Text = YMin
         Fenster.SkalierKnopf.PerformClick()
     End Sub
 
@@ -149,7 +149,7 @@ Public Class Form1Tests
     Public Sub Fahren_zeigt_Grenzen_Position_und_Abstand()
         FahrenStarten()
         Assert.True(Fenster.MalTimer.Enabled)
-        Assert.Equal({"170", "121", "340", "242"}, {Fenster.FahrMinXLabel.Text, Fenster.FahrMaxXLabel.Text, Fenster.FahrMaxYLabel.Text, Fenster.FahrMinYLabel.Text})
+        Assert.Equal({"170", "121", "340", "242"}, {Fenster.FahrMinXBox.Text, Fenster.FahrMaxXBox.Text, Fenster.FahrMaxYBox.Text, Fenster.FahrMinYBox.Text})
         Ticken(Fenster.MalTimer)
         Assert.Equal("11.400 s, Zeile 141", Fenster.FahrSekundeLabel.Text)
         Assert.Equal("Abstand 5.0 m, v = 141.0 km/h", Fenster.AbstandLabel.Text)
